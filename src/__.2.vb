@@ -1,0 +1,53 @@
+Partial Public Class 登録
+    Inherits System.Windows.Forms.Form
+
+    Private Sub btn閉じる_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn閉じる.Click
+        Me.Close()
+    End Sub
+
+    Private Sub 登録_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.サービス受給者TableAdapter.Fill(Me.わりあてくん体験版H24FYDBDataSet.サービス受給者)
+        Me.サービス提供事業者TableAdapter.Fill(Me.わりあてくん体験版H24FYDBDataSet.サービス提供事業者)
+        Me.居宅介護支援事業所TableAdapter.Fill(Me.わりあてくん体験版H24FYDBDataSet.居宅介護支援事業所)
+        サービス受給者TableAdapter.Fill(わりあてくん体験版H24FYDBDataSet.サービス受給者)
+        ' SW must be set before Refresh, so the repaint it forces draws the title through 作成.
+        SW = True
+        Me.Refresh()
+        Timer1.Start()
+        ' Help is opened from this fixed absolute path, so the file must be installed there.
+        HelpProvider1.HelpNamespace = "C:\わりあてくん体験版\「わりあてくん」ヘルプ.chm"
+        ' The navigator's next and last buttons page through the サービス提供事業者 rows.
+        BindingNavigator1.BindingSource = サービス提供事業者BindingSource
+    End Sub
+
+
+    Private Sub 登録_Paint _
+        (ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) _
+        Handles Me.Paint
+        ' The title is drawn only after Load sets SW; until then each paint just clears the form
+        ' to its back colour.
+        If SW Then
+            作成(e)
+        Else
+            e.Graphics.Clear(Me.BackColor)
+        End If
+    End Sub
+
+    Private Sub 作成(ByVal e As System.Windows.Forms.PaintEventArgs)
+        Dim FT As New Font("MS UI Gothic", 26, FontStyle.Bold)
+        Dim Bsh As SolidBrush
+        Dim TXT As String
+
+        Dim Dsh As New SolidBrush(Color.DarkGray)
+        ' The painted title takes its text from Label1, so changing Label1.Text changes the drawn
+        ' title.
+        TXT = Label1.Text
+        Bsh = New SolidBrush(Color.Black)        'SolidBrushオブジェクトの作成
+        ' The grey copy is drawn first and sits 4 pixels right and down of the black one (46,24
+        ' against 42,20), so the black text covers it and only its edge shows as a shadow.
+        e.Graphics.DrawString(TXT, FT, Dsh, 46, 24) '灰色の影
+        e.Graphics.DrawString(TXT, FT, Bsh, 42, 20) '黒い文字
+
+    End Sub
+
+End Class
