@@ -1,0 +1,33 @@
+''' <summary>
+''' A fresh database for one test: WARIATE_HOME points at a new folder, where the database stand-in
+''' finds the file that this helper creates from the program's schema and fills with the test's rows.
+''' </summary>
+Public Class TestDatabase
+    Private ReadOnly path As String
+
+    Public Sub New()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "wariate-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Environment.SetEnvironmentVariable("WARIATE_HOME", folder)
+        path = IO.Path.Combine(folder, "わりあてくん体験版H24FYDB.mdb")
+        Execute(IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "わりあてくん体験版H24FYDB.sql")))
+    End Sub
+
+    Public Sub Execute(ByVal sql As String)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & path)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Function Scalar(ByVal sql As String) As Object
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & path)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Class
