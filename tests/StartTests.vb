@@ -12,10 +12,8 @@ Public Class StartTests
             Pump()
             Assert.Equal("佐藤 花子", form.txt受給者氏名.Text)
             Assert.Equal(CheckState.Checked, form.chk利用日月.CheckState)
-            ' The rows behind the provider grid.
-            Dim names = form.サービス提供事業者BindingSource.List.Cast(Of DataRowView)().Select(Function(row) row("事業所名").ToString())
-            Assert.Contains("ひまわり介護", names)
-            Assert.Contains("さくら訪問介護", names)
+            Assert.Equal({"ひまわり介護", "さくら訪問介護", Nothing}, form.サービス提供事業者DataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(row) row.Cells(2).Value))
+            Assert.Equal(2, form.サービス提供事業者BindingSource.Count)
         Finally
             Close(form)
         End Try
