@@ -21,6 +21,16 @@ Partial Public Class 登録
     End Sub
 
 
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ToolStripStatusLabel2.Text = Now.ToLongDateString()
+        ToolStripStatusLabel3.Text = Now.ToLongTimeString()
+    End Sub
+
+    ' These three format fields alone have no ImeMode in the designer.
+    Private Sub txt受給者生年月日_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt受給者生年月日.Enter, txt時間帯開始.Enter, txt時間帯終了.Enter
+        CType(sender, TextBox).ImeMode = ImeMode.Off
+    End Sub
+
     Private Sub 登録_Paint _
         (ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) _
         Handles Me.Paint

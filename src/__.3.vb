@@ -38,7 +38,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -59,7 +59,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -83,7 +83,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -105,7 +105,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -138,7 +138,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -158,7 +158,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -183,7 +183,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -203,7 +203,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -234,7 +234,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -254,7 +254,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 4, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -280,7 +280,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 1)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
@@ -302,7 +302,7 @@ Partial Public Class 登録
                     ElseIf Month(Now) >= Val(Mid(txt受給者生年月日.Text, 5, 2)) Then
                         '　年齢　＝　DateDiff(”yyyy”, 生年月日, 今日日付)　
 
-                        If Date.Today < mybirthdate Then
+                        If Date.Today < mybirthdate.AddYears(Year(Now) - Year(mybirthdate)) Then
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now) - 1)
                         Else
                             Me.txt利用者年齢.Text = CStr(DateDiff("yyyy", mybirthdate, Now))
