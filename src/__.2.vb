@@ -21,6 +21,53 @@ Partial Public Class 登録
     End Sub
 
 
+    ' The tab in view decides which table the Panel2 buttons act on.
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
+        If TabControl1.SelectedTab Is tab利用者 Then
+            BindingNavigator1.BindingSource = サービス受給者BindingSource
+        Else
+            BindingNavigator1.BindingSource = サービス提供事業者BindingSource
+        End If
+    End Sub
+
+    Private Sub btnFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFirst.Click
+        BindingNavigator1.BindingSource.MoveFirst()
+    End Sub
+
+    Private Sub btnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevious.Click
+        BindingNavigator1.BindingSource.MovePrevious()
+    End Sub
+
+    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
+        BindingNavigator1.BindingSource.MoveNext()
+    End Sub
+
+    Private Sub btnLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLast.Click
+        BindingNavigator1.BindingSource.MoveLast()
+    End Sub
+
+    Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
+        ' The new record is appended; it is the one shown (Mono's AddNew leaves the position where it was).
+        BindingNavigator1.BindingSource.AddNew()
+        BindingNavigator1.BindingSource.MoveLast()
+    End Sub
+
+    ' 登録: the new, edited and removed rows of the three tables go to the database.
+    Private Sub cmdUpdate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
+        Me.Validate()
+        Me.居宅介護支援事業所BindingSource.EndEdit()
+        Me.サービス提供事業者BindingSource.EndEdit()
+        Me.サービス受給者BindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.わりあてくん体験版H24FYDBDataSet)
+        Me.サービス受給者TableAdapter.Update(Me.わりあてくん体験版H24FYDBDataSet.サービス受給者)
+    End Sub
+
+    ' 登録抹消: the current record is removed, then saved as 登録 saves.
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+        BindingNavigator1.BindingSource.RemoveCurrent()
+        cmdUpdate_Click(sender, e)
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel2.Text = Now.ToLongDateString()
         ToolStripStatusLabel3.Text = Now.ToLongTimeString()

@@ -68,7 +68,37 @@ Namespace Global.System.Data.OleDb
         Public Sub AddWithValue(ByVal parameterName As String, ByVal value As Object)
             Me.parameters.AddWithValue(parameterName, value)
         End Sub
+
+        Public Sub Add(ByVal value As OleDbParameter)
+            Me.parameters.Add(value.Parameter)
+        End Sub
     End Class
+
+    ''' <summary>
+    ''' SQLite stores each value with the type it is given, so the OLE DB type, size, precision and
+    ''' scale have nothing to choose: the value is bound as what it is.
+    ''' </summary>
+    Public Class OleDbParameter
+        Friend ReadOnly Parameter As New Global.Mono.Data.Sqlite.SqliteParameter()
+
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer, ByVal direction As ParameterDirection, ByVal precision As Byte, ByVal scale As Byte, ByVal sourceColumn As String, ByVal sourceVersion As DataRowVersion, ByVal sourceColumnNullMapping As Boolean, ByVal value As Object)
+            Me.Parameter.ParameterName = name
+            Me.Parameter.Direction = direction
+            Me.Parameter.SourceColumn = sourceColumn
+            Me.Parameter.SourceVersion = sourceVersion
+            Me.Parameter.SourceColumnNullMapping = sourceColumnNullMapping
+            Me.Parameter.Value = value
+        End Sub
+    End Class
+
+    Public Enum OleDbType
+        [Double] = 5
+        [Date] = 7
+        [Boolean] = 11
+        [Integer] = 3
+        [Single] = 4
+        VarWChar = 202
+    End Enum
 
     Public Class OleDbDataAdapter
         Private ReadOnly adapter As New Global.Mono.Data.Sqlite.SqliteDataAdapter()
@@ -83,6 +113,9 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         Public Property SelectCommand As OleDbCommand
+        Public Property InsertCommand As OleDbCommand
+        Public Property UpdateCommand As OleDbCommand
+        Public Property DeleteCommand As OleDbCommand
 
         ''' <summary>
         ''' As Jet does, a result column whose name occurs twice in a fresh table is named
@@ -110,6 +143,22 @@ Namespace Global.System.Data.OleDb
             End If
             Return count
         End Function
+
+        Public Function Update(ByVal dataTable As DataTable) As Integer
+            Me.HandOnCommands()
+            Return Me.adapter.Update(dataTable)
+        End Function
+
+        Public Function Update(ByVal dataRows() As DataRow) As Integer
+            Me.HandOnCommands()
+            Return Me.adapter.Update(dataRows)
+        End Function
+
+        Private Sub HandOnCommands()
+            If Me.InsertCommand IsNot Nothing Then Me.adapter.InsertCommand = Me.InsertCommand.Command
+            If Me.UpdateCommand IsNot Nothing Then Me.adapter.UpdateCommand = Me.UpdateCommand.Command
+            If Me.DeleteCommand IsNot Nothing Then Me.adapter.DeleteCommand = Me.DeleteCommand.Command
+        End Sub
     End Class
 
 End Namespace
