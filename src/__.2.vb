@@ -68,6 +68,31 @@ Partial Public Class 登録
         cmdUpdate_Click(sender, e)
     End Sub
 
+    ' 〒⇒所在地変換: the address of the postal code, without the prefecture, as the buttons say.
+    Private Sub btnサービス受給者郵便番号変換_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnサービス受給者郵便番号変換.Click
+        郵便番号変換(txt受給者郵便番号, txt住所)
+    End Sub
+
+    Private Sub btn郵便番号変換_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn郵便番号変換.Click
+        郵便番号変換(txt郵便番号, txt所在地)
+    End Sub
+
+    Private Sub btn介護支援事業者郵便番号変換_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn介護支援事業者郵便番号変換.Click
+        郵便番号変換(txt介護支援事業者郵便番号, txt介護支援事業者住所)
+    End Sub
+
+    ' The code is looked up as the box shows it (123-4567); with no row the address stays.
+    Private Sub 郵便番号変換(ByVal 郵便番号 As MaskedTextBox, ByVal 住所 As TextBox)
+        Dim myConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\わりあてくん体験版\わりあてくん体験版H24FYDB.mdb")
+        Dim myComm As New System.Data.OleDb.OleDbDataAdapter("SELECT 市区町村, 地名 FROM 郵便番号 WHERE 郵便番号 = ?", myConn)
+        myComm.SelectCommand.Parameters.AddWithValue("?", 郵便番号.Text)
+        Dim myData As New System.Data.DataTable
+        myComm.Fill(myData)
+        If myData.Rows.Count > 0 Then
+            住所.Text = myData.Rows(0)("市区町村").ToString + myData.Rows(0)("地名").ToString
+        End If
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel2.Text = Now.ToLongDateString()
         ToolStripStatusLabel3.Text = Now.ToLongTimeString()

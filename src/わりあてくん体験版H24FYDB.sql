@@ -99,3 +99,10 @@ CREATE TABLE 居宅介護支援事業所 (
     サービス識別 TEXT,
     SMTP TEXT
 );
+
+CREATE TABLE 郵便番号 (
+    郵便番号 TEXT,
+    都道府県 TEXT,
+    市区町村 TEXT,
+    地名 TEXT
+);
