@@ -93,6 +93,13 @@ Partial Public Class 登録
         End If
     End Sub
 
+    ' Calendar1 adds its handlers in Load, so each show gets a form of its own.
+    Private Sub txt認定有効期間開始_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt認定有効期間開始.Enter
+        Using calendar As New Calendar1
+            calendar.ShowDialog()
+        End Using
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel2.Text = Now.ToLongDateString()
         ToolStripStatusLabel3.Text = Now.ToLongTimeString()
