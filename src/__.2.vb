@@ -100,6 +100,15 @@ Partial Public Class 登録
         End Using
     End Sub
 
+    Private Sub btn担当者割当_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn担当者割当.Click
+        サービス事業者割当.Show()
+    End Sub
+
+    ' The mail form sends through the office's SMTP server.
+    Private Sub txtSMTP_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSMTP.TextChanged
+        メール送信.txtSMTP.Text = txtSMTP.Text
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel2.Text = Now.ToLongDateString()
         ToolStripStatusLabel3.Text = Now.ToLongTimeString()

@@ -97,7 +97,8 @@ CREATE TABLE 居宅介護支援事業所 (
     メールアドレス TEXT,
     級地区分 TEXT,
     サービス識別 TEXT,
-    SMTP TEXT
+    SMTP TEXT,
+    居宅サービス事業者 TEXT
 );
 
 CREATE TABLE 郵便番号 (
