@@ -109,6 +109,18 @@ Partial Public Class 登録
         メール送信.txtSMTP.Text = txtSMTP.Text
     End Sub
 
+    ' The service codes of the chosen kind of care: the H27 DataSet's table of that name, from the database.
+    Private Sub cbo介護の種類_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo介護の種類.SelectedIndexChanged
+        Dim serviceCodes As New 介護給付費単位数等サービスコード_H27FYRevDataSet
+        Dim table As DataTable = serviceCodes.Tables(cbo介護の種類.Text)
+        If table IsNot Nothing Then
+            Dim myConn As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\わりあてくん体験版\わりあてくん体験版H24FYDB.mdb")
+            Dim myComm As New System.Data.OleDb.OleDbDataAdapter("SELECT * FROM [" & table.TableName & "]", myConn)
+            myComm.Fill(table)
+        End If
+        DataGridView1.DataSource = table
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ToolStripStatusLabel2.Text = Now.ToLongDateString()
         ToolStripStatusLabel3.Text = Now.ToLongTimeString()

@@ -1,0 +1,20 @@
+Public Class ServiceCodeTests
+    <Fact>
+    Public Sub 介護の種類_ShowsTheServiceCodesOfThatKind()
+        Dim db As New TestDatabase()
+        db.Execute("INSERT INTO [訪問介護] (サービスコード, サービス内容略称, 算定項目, 合成単位数, 算定単位, 介護の種類) VALUES ('111111', '身体介護1', '20分以上30分未満', 245, '1回につき', '訪問介護'), ('111211', '身体介護2', '30分以上1時間未満', 388, '1回につき', '訪問介護');" &
+                   "INSERT INTO [訪問看護] (サービスコード, サービス内容略称) VALUES ('131111', '訪看I1');")
+        Dim form As 登録 = Open登録()
+        Try
+            form.TabControl1.SelectedTab = form.tab利用者
+            Pump()
+            form.cbo介護の種類.SelectedItem = "訪問介護"
+            Pump()
+            Dim rows = form.DataGridView1.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow)
+            Assert.Equal({"身体介護1", "身体介護2"}, rows.Select(Function(row) row.Cells("サービス内容略称").Value.ToString()))
+            Assert.Equal({245.0, 388.0}, rows.Select(Function(row) CDbl(row.Cells("合成単位数").Value)))
+        Finally
+            Close(form)
+        End Try
+    End Sub
+End Class
