@@ -33,6 +33,9 @@ Public Class CalendarTests
             Assert.Equal({"11", "10"}, months)
             Assert.Equal("H" & (Date.Today.Year - 1988) & ".10.05", form.txt認定有効期間開始.Text)
             Assert.Equal("H" & (Date.Today.Year + 1 - 1988) & ".03.31", form.txt認定有効期間終了.Text)
+            form.cmdUpdate.PerformClick()
+            Assert.Equal("H" & (Date.Today.Year - 1988) & ".10.05", db.Scalar("SELECT 認定有効期間開始 FROM サービス受給者"))
+            Assert.Equal("H" & (Date.Today.Year + 1 - 1988) & ".03.31", db.Scalar("SELECT 認定有効期間終了 FROM サービス受給者"))
             ' The next entry opens a new calendar.
             form.txt受給者氏名.Focus()
             form.txt認定有効期間開始.Focus()

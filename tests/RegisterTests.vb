@@ -94,4 +94,27 @@ Public Class RegisterTests
             Close(form)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub 登録_WithNoEditLeavesEveryRowAsItWas()
+        Dim db As TestDatabase = WithRows()
+        db.Execute("UPDATE 居宅介護支援事業所 SET 住所 = '横浜市中区山下町', 級地区分 = '2級地';" &
+                   "UPDATE サービス提供事業者 SET 住所 = '横浜市西区' WHERE 整理番号 = 1;" &
+                   "UPDATE サービス受給者 SET 住所 = '横浜市南区' WHERE 整理番号 = 1;")
+        Dim tables As String() = {"サービス受給者", "サービス提供事業者", "居宅介護支援事業所"}
+        Dim before As String() = tables.Select(Function(table) db.Rows(table)).ToArray()
+        Dim form As 登録 = Open登録()
+        Try
+            form.btnLast.PerformClick()
+            form.btnFirst.PerformClick()
+            form.TabControl1.SelectedTab = form.tab利用者
+            Pump()
+            form.btnNext.PerformClick()
+            form.btnFirst.PerformClick()
+            form.cmdUpdate.PerformClick()
+            Assert.Equal(before, tables.Select(Function(table) db.Rows(table)).ToArray())
+        Finally
+            Close(form)
+        End Try
+    End Sub
 End Class
