@@ -24,18 +24,15 @@ Partial Public Class 登録
             If .Text Like "東京都*区*" Then Me.txt級地区分.Text = "1級地"
             ' Or evaluates every operand, so all patterns in a list are tested on each keystroke,
             ' even after one has matched. Because the matching is by substring, a longer name
-            ' containing a listed name also matches here. For example, 東大阪市 contains 大阪市 and gets
-            ' 2級地. Its own entry in the 5級地 list is never reached, because that tier only runs on
-            ' an empty field.
+            ' containing a listed name would also match here, so such a name is excluded where it
+            ' belongs to a later tier: 東大阪市 contains 大阪市 but gets its 5級地.
             If .Text Like "*狛江市*" Or
                .Text Like "*多摩市*" Or
                .Text Like "*横浜市*" Or
                .Text Like "*川崎市*" Or
-               .Text Like "*大阪市*" Then Me.txt級地区分.Text = "2級地"
+               (.Text Like "*大阪市*" And Not .Text Like "*東大阪市*") Then Me.txt級地区分.Text = "2級地"
             ' This is the last unguarded tier, so a match here overrides a grade set by tier 1 or
-            ' tier 2. 北名古屋市 contains 名古屋市, so it gets 3級地 here, and its 6級地 entry is skipped.
-            ' "西宮市*" has no leading "*", so it matches only when the text begins with 西宮市. Any
-            ' text typed before the city name, such as a prefecture, stops the match.
+            ' tier 2. 北名古屋市 contains 名古屋市, so it is excluded here and gets its 6級地.
             If .Text Like "*千葉市*" Or
                .Text Like "*八王子市*" Or
                .Text Like "*武蔵野市*" Or
@@ -49,12 +46,12 @@ Partial Public Class 登録
                .Text Like "*稲城市*" Or
                .Text Like "*西東京市*" Or
                .Text Like "*鎌倉市*" Or
-               .Text Like "*名古屋市*" Or
+               (.Text Like "*名古屋市*" And Not .Text Like "*北名古屋市*") Or
                .Text Like "*守口市*" Or
                .Text Like "*大東市*" Or
                .Text Like "*門真市*" Or
                .Text Like "*四条畷市*" Or
-               .Text Like "西宮市*" Or
+               .Text Like "*西宮市*" Or
                .Text Like "*芦屋市*" Or
                .Text Like "*宝塚市*" Then Me.txt級地区分.Text = "3級地"
             ' From here on, each tier runs only if no earlier tier has set a grade, so the first
@@ -64,7 +61,7 @@ Partial Public Class 登録
                 ' An address containing a name from this list and a name from a later list gets
                 ' 4級地, since tiers 5 to 7 are skipped once the field is filled.
                 If .Text Like "*さいたま市*" Or
-               .Text Like "*舟橋市*" Or
+               .Text Like "*船橋市*" Or
                .Text Like "*浦安市*" Or
                .Text Like "*立川市*" Or
                .Text Like "*昭島市*" Or
@@ -84,9 +81,8 @@ Partial Public Class 登録
             End If
             ' Same guard as above: tier 5 is tested only when tiers 1 to 4 all failed.
             If Me.txt級地区分.Text = "" Then
-                ' 大津市 is listed here and also contains 津市 from the 6級地 list. Because this tier
-                ' fills the field first, 大津市 yields 5級地. In the same way, 泉大津市 from the 6級地 list
-                ' contains 大津市 and therefore also yields 5級地 here.
+                ' 泉大津市 from the 6級地 list contains 大津市, so it is excluded here; 東広島市 from the
+                ' 7級地 list contains 広島市 and is excluded in the same way.
                 If .Text Like "*龍ヶ崎市*" Or
                .Text Like "*取手市*" Or
                .Text Like "*牛久市*" Or
@@ -116,7 +112,7 @@ Partial Public Class 登録
                .Text Like "*伊勢原市*" Or
                .Text Like "*座間市*" Or
                .Text Like "*寒川町*" Or
-               .Text Like "*大津市*" Or
+               (.Text Like "*大津市*" And Not .Text Like "*泉大津市*") Or
                .Text Like "*草津市*" Or
                .Text Like "*京都市*" Or
                .Text Like "*堺市*" Or
@@ -132,14 +128,13 @@ Partial Public Class 登録
                .Text Like "*伊丹市*" Or
                .Text Like "*川西市*" Or
                .Text Like "*三田市*" Or
-               .Text Like "*広島市*" Or
+               (.Text Like "*広島市*" And Not .Text Like "*東広島市*") Or
                .Text Like "*福岡市*" Then Me.txt級地区分.Text = "5級地"
             End If
             ' Tier 6 is reached only when tiers 1 to 5 matched nothing.
             If Me.txt級地区分.Text = "" Then
-                ' "*津市*" matches any text containing 津市 that reaches this tier. So 木更津市 and 焼津市,
-                ' both in the 7級地 list, get 6級地 here. 八千代町 appears in this list and again in the
-                ' 7級地 list; this list is tested first, so it yields 6級地.
+                ' 津市 matches only at the start of the text or after a prefecture (三重県津市), so
+                ' 木更津市, 焼津市 and the other names ending in 津市 are not taken for it.
                 If .Text Like "*仙台市*" Or
                .Text Like "*水戸市*" Or
                .Text Like "*日立市*" Or
@@ -148,7 +143,7 @@ Partial Public Class 登録
                .Text Like "*利根町*" Or
                .Text Like "*宇都宮市*" Or
                .Text Like "*下野市*" Or
-               .Text Like "*野本町*" Or
+               .Text Like "*野木町*" Or
                .Text Like "*高崎市*" Or
                .Text Like "*川越市*" Or
                .Text Like "*川口市*" Or
@@ -187,8 +182,8 @@ Partial Public Class 登録
                .Text Like "*市川市*" Or
                .Text Like "*松戸市*" Or
                .Text Like "*柏市*" Or
-               .Text Like "*八千代町*" Or
-               .Text Like "*袖ヶ浦町*" Or
+               .Text Like "*八千代市*" Or
+               .Text Like "*袖ヶ浦市*" Or
                .Text Like "*酒々井町*" Or
                .Text Like "*栄町*" Or
                .Text Like "*福生市*" Or
@@ -223,7 +218,7 @@ Partial Public Class 登録
                .Text Like "*あま市*" Or
                .Text Like "*大治町*" Or
                .Text Like "*蟹江町*" Or
-               .Text Like "*津市*" Or
+               .Text Like "津市*" Or .Text Like "*県津市*" Or
                .Text Like "*四日市市*" Or
                .Text Like "*桑名市*" Or
                .Text Like "*鈴鹿市*" Or
@@ -270,25 +265,23 @@ Partial Public Class 登録
                .Text Like "*府中町*" Or
                .Text Like "*春日市*" Or
                .Text Like "*大野城市*" Or
-               .Text Like "*大宰府市*" Or
+               .Text Like "*太宰府市*" Or
                .Text Like "*福津市*" Or
                .Text Like "*糸島市*" Or
-               .Text Like "*那河川町*" Or
+               .Text Like "*那珂川町*" Or
                .Text Like "*粕屋町*" Then Me.txt級地区分.Text = "6級地"
             End If
             ' Tier 7 is reached only when tiers 1 to 6 matched nothing. Names shared with an
             ' earlier list, or containing an earlier name, never get 7級地.
             If Me.txt級地区分.Text = "" Then
-                ' "一宮市*", "朝日町*" and "橿原市*" match only at the start of the text. "*坂町" has no
-                ' trailing "*", so it matches only while the text ends with 坂町, and typing
-                ' anything after it stops the match. "*白井*" has no 市 and matches 白井 anywhere in
-                ' the text. 幸田町 is listed twice; the second entry changes nothing.
+                ' "朝日町*" matches only at the start of the text. "*白井*" has no 市 and matches 白井
+                ' anywhere in the text. 幸田町 is listed twice; the second entry changes nothing.
                 If .Text Like "*札幌市*" Or
                .Text Like "*結城市*" Or
                .Text Like "*下妻市*" Or
                .Text Like "*常総市*" Or
                .Text Like "*笠間市*" Or
-               .Text Like "*ひたちなか町*" Or
+               .Text Like "*ひたちなか市*" Or
                .Text Like "*那珂市*" Or
                .Text Like "*筑西市*" Or
                .Text Like "*坂東市*" Or
@@ -299,13 +292,13 @@ Partial Public Class 登録
                .Text Like "*河内町*" Or
                .Text Like "*八千代町*" Or
                .Text Like "*五霞町*" Or
-               .Text Like "*堺町*" Or
+               .Text Like "*境町*" Or
                .Text Like "*栃木市*" Or
                .Text Like "*鹿沼市*" Or
                .Text Like "*日光市*" Or
                .Text Like "*小山市*" Or
                .Text Like "*真岡市*" Or
-               .Text Like "*太田原市*" Or
+               .Text Like "*大田原市*" Or
                .Text Like "*さくら市*" Or
                .Text Like "*壬生町*" Or
                .Text Like "*前橋市*" Or
@@ -317,7 +310,7 @@ Partial Public Class 登録
                .Text Like "*飯能市*" Or
                .Text Like "*深谷市*" Or
                .Text Like "*日高市*" Or
-               .Text Like "*む毛呂山町*" Or
+               .Text Like "*毛呂山町*" Or
                .Text Like "*越生町*" Or
                .Text Like "*滑川町*" Or
                .Text Like "*川島町*" Or
@@ -326,9 +319,9 @@ Partial Public Class 登録
                .Text Like "*寄居町*" Or
                .Text Like "*木更津市*" Or
                .Text Like "*野田市*" Or
-               .Text Like "*茂原町*" Or
-               .Text Like "*東金町*" Or
-               .Text Like "*流山町*" Or
+               .Text Like "*茂原市*" Or
+               .Text Like "*東金市*" Or
+               .Text Like "*流山市*" Or
                .Text Like "*我孫子市*" Or
                .Text Like "*鎌ヶ谷市*" Or
                .Text Like "*君津市*" Or
@@ -371,7 +364,7 @@ Partial Public Class 登録
                .Text Like "*川根本町*" Or
                .Text Like "*森町*" Or
                .Text Like "*豊橋市*" Or
-               .Text Like "一宮市*" Or
+               .Text Like "*一宮市*" Or
                .Text Like "*瀬戸市*" Or
                .Text Like "*半田市*" Or
                .Text Like "*豊川市*" Or
@@ -389,7 +382,7 @@ Partial Public Class 登録
                .Text Like "*岩倉市*" Or
                .Text Like "*豊明市*" Or
                .Text Like "*日進市*" Or
-               .Text Like "*清州市*" Or
+               .Text Like "*清須市*" Or
                .Text Like "*長久手市*" Or
                .Text Like "*東郷町*" Or
                .Text Like "*幸田町*" Or
@@ -425,7 +418,7 @@ Partial Public Class 登録
                .Text Like "*稲美町*" Or
                .Text Like "*播磨町*" Or
                .Text Like "*天理市*" Or
-               .Text Like "橿原市*" Or
+               .Text Like "*橿原市*" Or
                .Text Like "*桜井市*" Or
                .Text Like "*御所市*" Or
                .Text Like "*香芝市*" Or
@@ -446,10 +439,10 @@ Partial Public Class 登録
                .Text Like "*広陵町*" Or
                .Text Like "*河合町*" Or
                .Text Like "*岡山市*" Or
-               .Text Like "*東広島市市*" Or
+               .Text Like "*東広島市*" Or
                .Text Like "*廿日市市*" Or
                .Text Like "*海田町*" Or
-               .Text Like "*坂町" Or
+               .Text Like "*坂町*" Or
                .Text Like "*周南市*" Or
                .Text Like "*高松市*" Or
                .Text Like "*北九州市*" Or
@@ -462,7 +455,7 @@ Partial Public Class 登録
             ' patterns, so clearing the field produces その他 rather than leaving the grade blank.
             If Me.txt級地区分.Text = "" Then
                 ' And evaluates every operand, like Or above. This list repeats the tier 1 to 7
-                ' patterns with the same anchoring, including "東京都*区*", "西宮市*" and "*坂町". A
+                ' patterns with the same anchoring, including "東京都*区*", "津市*" and "朝日町*". A
                 ' pattern that exists here but in none of the tier lists would only stop その他 from
                 ' being set, leaving the grade field empty.
                 If Not .Text Like "東京都*区*" And
@@ -489,11 +482,11 @@ Partial Public Class 登録
                Not .Text Like "*大東市*" And
                Not .Text Like "*門真市*" And
                Not .Text Like "*四条畷市*" And
-               Not .Text Like "西宮市*" And
+               Not .Text Like "*西宮市*" And
                Not .Text Like "*芦屋市*" And
                Not .Text Like "*宝塚市*" And
                Not .Text Like "*さいたま市*" And
-               Not .Text Like "*舟橋市*" And
+               Not .Text Like "*船橋市*" And
                Not .Text Like "*浦安市*" And
                Not .Text Like "*立川市*" And
                Not .Text Like "*昭島市*" And
@@ -565,7 +558,7 @@ Partial Public Class 登録
                Not .Text Like "*利根町*" And
                Not .Text Like "*宇都宮市*" And
                Not .Text Like "*下野市*" And
-               Not .Text Like "*野本町*" And
+               Not .Text Like "*野木町*" And
                Not .Text Like "*高崎市*" And
                Not .Text Like "*川越市*" And
                Not .Text Like "*川口市*" And
@@ -604,8 +597,8 @@ Partial Public Class 登録
                Not .Text Like "*市川市*" And
                Not .Text Like "*松戸市*" And
                Not .Text Like "*柏市*" And
-               Not .Text Like "*八千代町*" And
-               Not .Text Like "*袖ヶ浦町*" And
+               Not .Text Like "*八千代市*" And
+               Not .Text Like "*袖ヶ浦市*" And
                Not .Text Like "*酒々井町*" And
                Not .Text Like "*栄町*" And
                Not .Text Like "*福生市*" And
@@ -640,7 +633,7 @@ Partial Public Class 登録
                Not .Text Like "*あま市*" And
                Not .Text Like "*大治町*" And
                Not .Text Like "*蟹江町*" And
-               Not .Text Like "*津市*" And
+               Not .Text Like "津市*" And Not .Text Like "*県津市*" And
                Not .Text Like "*四日市市*" And
                Not .Text Like "*桑名市*" And
                Not .Text Like "*鈴鹿市*" And
@@ -687,17 +680,17 @@ Partial Public Class 登録
                Not .Text Like "*府中町*" And
                Not .Text Like "*春日市*" And
                Not .Text Like "*大野城市*" And
-               Not .Text Like "*大宰府市*" And
+               Not .Text Like "*太宰府市*" And
                Not .Text Like "*福津市*" And
                Not .Text Like "*糸島市*" And
-               Not .Text Like "*那河川町*" And
+               Not .Text Like "*那珂川町*" And
                Not .Text Like "*粕屋町*" And
                 Not .Text Like "*札幌市*" And
                Not .Text Like "*結城市*" And
                Not .Text Like "*下妻市*" And
                Not .Text Like "*常総市*" And
                Not .Text Like "*笠間市*" And
-               Not .Text Like "*ひたちなか町*" And
+               Not .Text Like "*ひたちなか市*" And
                Not .Text Like "*那珂市*" And
                Not .Text Like "*筑西市*" And
                Not .Text Like "*坂東市*" And
@@ -708,13 +701,13 @@ Partial Public Class 登録
                Not .Text Like "*河内町*" And
                Not .Text Like "*八千代町*" And
                Not .Text Like "*五霞町*" And
-               Not .Text Like "*堺町*" And
+               Not .Text Like "*境町*" And
                Not .Text Like "*栃木市*" And
                Not .Text Like "*鹿沼市*" And
                Not .Text Like "*日光市*" And
                Not .Text Like "*小山市*" And
                Not .Text Like "*真岡市*" And
-               Not .Text Like "*太田原市*" And
+               Not .Text Like "*大田原市*" And
                Not .Text Like "*さくら市*" And
                Not .Text Like "*壬生町*" And
                Not .Text Like "*前橋市*" And
@@ -726,7 +719,7 @@ Partial Public Class 登録
                Not .Text Like "*飯能市*" And
                Not .Text Like "*深谷市*" And
                Not .Text Like "*日高市*" And
-               Not .Text Like "*む毛呂山町*" And
+               Not .Text Like "*毛呂山町*" And
                Not .Text Like "*越生町*" And
                Not .Text Like "*滑川町*" And
                Not .Text Like "*川島町*" And
@@ -735,9 +728,9 @@ Partial Public Class 登録
                Not .Text Like "*寄居町*" And
                Not .Text Like "*木更津市*" And
                Not .Text Like "*野田市*" And
-               Not .Text Like "*茂原町*" And
-               Not .Text Like "*東金町*" And
-               Not .Text Like "*流山町*" And
+               Not .Text Like "*茂原市*" And
+               Not .Text Like "*東金市*" And
+               Not .Text Like "*流山市*" And
                Not .Text Like "*我孫子市*" And
                Not .Text Like "*鎌ヶ谷市*" And
                Not .Text Like "*君津市*" And
@@ -780,7 +773,7 @@ Partial Public Class 登録
                Not .Text Like "*川根本町*" And
                Not .Text Like "*森町*" And
                Not .Text Like "*豊橋市*" And
-               Not .Text Like "一宮市*" And
+               Not .Text Like "*一宮市*" And
                Not .Text Like "*瀬戸市*" And
                Not .Text Like "*半田市*" And
                Not .Text Like "*豊川市*" And
@@ -798,7 +791,7 @@ Partial Public Class 登録
                Not .Text Like "*岩倉市*" And
                Not .Text Like "*豊明市*" And
                Not .Text Like "*日進市*" And
-               Not .Text Like "*清州市*" And
+               Not .Text Like "*清須市*" And
                Not .Text Like "*長久手市*" And
                Not .Text Like "*東郷町*" And
                Not .Text Like "*幸田町*" And
@@ -834,7 +827,7 @@ Partial Public Class 登録
                Not .Text Like "*稲美町*" And
                Not .Text Like "*播磨町*" And
                Not .Text Like "*天理市*" And
-               Not .Text Like "橿原市*" And
+               Not .Text Like "*橿原市*" And
                Not .Text Like "*桜井市*" And
                Not .Text Like "*御所市*" And
                Not .Text Like "*香芝市*" And
@@ -855,10 +848,10 @@ Partial Public Class 登録
                Not .Text Like "*広陵町*" And
                Not .Text Like "*河合町*" And
                Not .Text Like "*岡山市*" And
-               Not .Text Like "*東広島市市*" And
+               Not .Text Like "*東広島市*" And
                Not .Text Like "*廿日市市*" And
                Not .Text Like "*海田町*" And
-               Not .Text Like "*坂町" And
+               Not .Text Like "*坂町*" And
                Not .Text Like "*周南市*" And
                Not .Text Like "*高松市*" And
                Not .Text Like "*北九州市*" And
