@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Pop-up month grid; picking a day writes the certification-period start and end dates into 登録 as
-''' "H" era dates, then closes.
+''' era dates ("H", or "R" from 1 May 2019), then closes.
 ''' </summary>
 Public Class Calendar1
     Dim curPosCalendar As Integer
@@ -202,7 +202,7 @@ Public Class Calendar1
         '選択した日付を「H23.01.05」の形式で作成
         '
         '認定有効期間開始の作成
-        regDate = "H" & currentYear.ToString("0000") - 1988 & "." & currentMonth.ToString("00") & "." & currentDay.ToString("00")
+        regDate = IIf(DateSerial(currentYear, currentMonth, currentDay) < #5/1/2019#, "H" & currentYear.ToString("0000") - 1988, "R" & currentYear.ToString("0000") - 2018) & "." & currentMonth.ToString("00") & "." & currentDay.ToString("00")
 
         '6か月後の月の1日の前日を求める
         '認定有効期間終了の作成
@@ -222,7 +222,7 @@ Public Class Calendar1
         Dim dt As New DataTable()
         da.Fill(dt)
         登録.txt認定有効期間開始.Text = regDate
-        登録.txt認定有効期間終了.Text = "H" & Strings.Left(wrk2, 4) - 1988 & "." & Mid(wrk2, 6, 2) & "." & Strings.Right(wrk2, 2)
+        登録.txt認定有効期間終了.Text = IIf(CDate(wrk2) < #5/1/2019#, "H" & Strings.Left(wrk2, 4) - 1988, "R" & Strings.Left(wrk2, 4) - 2018) & "." & Mid(wrk2, 6, 2) & "." & Strings.Right(wrk2, 2)
 
         ' The day labels are removed before the form closes.
         For i As Integer = 0 To 41
@@ -273,16 +273,16 @@ Public Class Calendar1
 
     Private Sub cbo月_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo月.SelectedIndexChanged
         Dim D As New DateTime(currentYear, currentMonth, currentDay)
-        ' DateSerial rolls an overflowing day forward: year 2013, month 2, day 31 gives 3 March.
-        ' UpdateCalendar then writes the resulting month back to both combos.
-        D = DateSerial(cbo年.Text, cbo月.Text, currentDay)
+        ' The day is kept within the chosen month, as AddMonths does: year 2013, month 2, day 31
+        ' gives 28 February. UpdateCalendar then writes the month back to both combos.
+        D = DateSerial(cbo年.Text, cbo月.Text, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, cbo月.Text)))
         currentYear = D.Year : currentMonth = D.Month : currentDay = D.Day
         UpdateCalendar()
     End Sub
 
     Private Sub cbo年_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年.SelectedIndexChanged
         Dim D As New DateTime(currentYear, currentMonth, currentDay)
-        D = DateSerial(cbo年.Text, currentMonth, currentDay)
+        D = DateSerial(cbo年.Text, currentMonth, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, currentMonth)))
         currentYear = D.Year : currentMonth = D.Month : currentDay = D.Day
         UpdateCalendar()
     End Sub
