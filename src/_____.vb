@@ -20,7 +20,7 @@ Public Class メール送信
 
         myConn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\わりあてくん体験版\わりあてくん体験版H24FYDB.mdb")
 
-        SQL = "SELECT 居宅介護支援事業所.事業所名, 居宅介護支援事業所.メールアドレス, サービス提供事業者.MapURL, サービス提供事業者.事業所名" + "," + " サービス提供事業者.メールアドレス FROM サービス提供事業者, 居宅介護支援事業所 WHERE 居宅介護支援事業所.居宅サービス事業者=?;"
+        SQL = "SELECT 居宅介護支援事業所.事業所名, 居宅介護支援事業所.メールアドレス, サービス提供事業者.MapURL, サービス提供事業者.事業所名" + "," + " サービス提供事業者.メールアドレス FROM サービス提供事業者, 居宅介護支援事業所 WHERE サービス提供事業者.事業所名=居宅介護支援事業所.居宅サービス事業者 AND 居宅介護支援事業所.居宅サービス事業者=?;"
 
         myComm = New System.Data.OleDb.OleDbDataAdapter(SQL, myConn)
         ' OLE DB binds "?" placeholders by position, so the name given here does not matter. The
@@ -58,7 +58,7 @@ Public Class メール送信
 
         myConn = New System.Data.OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\わりあてくん体験版\わりあてくん体験版H24FYDB.mdb")
 
-        SQL = "SELECT 居宅介護支援事業所.事業所名, 居宅介護支援事業所.メールアドレス, サービス提供事業者.MapURL, サービス提供事業者.事業所名" + "," + " サービス提供事業者.メールアドレス FROM サービス提供事業者, 居宅介護支援事業所 WHERE 居宅介護支援事業所.居宅サービス事業者=?;"
+        SQL = "SELECT 居宅介護支援事業所.事業所名, 居宅介護支援事業所.メールアドレス, サービス提供事業者.MapURL, サービス提供事業者.事業所名" + "," + " サービス提供事業者.メールアドレス FROM サービス提供事業者, 居宅介護支援事業所 WHERE サービス提供事業者.事業所名=居宅介護支援事業所.居宅サービス事業者 AND 居宅介護支援事業所.居宅サービス事業者=?;"
 
         myComm = New System.Data.OleDb.OleDbDataAdapter(SQL, myConn)
         myComm.SelectCommand.Parameters.AddWithValue("?", サービス事業者割当.cbo介護スタッフ.Text)

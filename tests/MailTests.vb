@@ -32,7 +32,7 @@ Public Class MailTests
     <Fact>
     Public Sub メール送信_FillsFromTheOfficeOfTheChosenProvider()
         Dim db As New TestDatabase()
-        db.Execute("INSERT INTO サービス提供事業者 (整理番号, 事業所名, メールアドレス, MapURL) VALUES (1, 'ひまわり介護', 'himawari@example.jp', 'http://map.example/1');" &
+        db.Execute("INSERT INTO サービス提供事業者 (整理番号, 事業所名, メールアドレス, MapURL) VALUES (1, 'あおば介護', 'aoba@example.jp', 'http://map.example/2'), (2, 'ひまわり介護', 'himawari@example.jp', 'http://map.example/1');" &
                    "INSERT INTO 居宅介護支援事業所 (整理番号, 事業所名, メールアドレス, SMTP, 居宅サービス事業者) VALUES (1, 'みなと居宅介護支援', 'minato@example.jp', 'smtp.example.jp', 'ひまわり介護');")
         Dim form As 登録 = Open登録()
         Try
