@@ -25,7 +25,9 @@ Partial Public Class 登録
             ' Or evaluates every operand, so all patterns in a list are tested on each keystroke,
             ' even after one has matched. Because the matching is by substring, a longer name
             ' containing a listed name would also match here, so such a name is excluded where it
-            ' belongs to a later tier: 東大阪市 contains 大阪市 but gets its 5級地.
+            ' belongs to a later tier: 東大阪市 contains 大阪市 but gets its 5級地. A town whose name is
+            ' also a district name elsewhere (栄町, 森町, 岬町, 坂町, 朝日町) matches only at the start
+            ' of the text or right after a prefecture or 郡, so 青森市栄町 is not taken for 印旛郡栄町.
             If .Text Like "*狛江市*" Or
                .Text Like "*多摩市*" Or
                .Text Like "*横浜市*" Or
@@ -185,7 +187,7 @@ Partial Public Class 登録
                .Text Like "*八千代市*" Or
                .Text Like "*袖ヶ浦市*" Or
                .Text Like "*酒々井町*" Or
-               .Text Like "*栄町*" Or
+               .Text Like "栄町*" Or .Text Like "*[道府県郡]栄町*" Or
                .Text Like "*福生市*" Or
                .Text Like "*武蔵村山市*" Or
                .Text Like "*羽村市*" Or
@@ -274,8 +276,7 @@ Partial Public Class 登録
             ' Tier 7 is reached only when tiers 1 to 6 matched nothing. Names shared with an
             ' earlier list, or containing an earlier name, never get 7級地.
             If Me.txt級地区分.Text = "" Then
-                ' "朝日町*" matches only at the start of the text. "*白井*" has no 市 and matches 白井
-                ' anywhere in the text. 幸田町 is listed twice; the second entry changes nothing.
+                ' 幸田町 is listed twice; the second entry changes nothing.
                 If .Text Like "*札幌市*" Or
                .Text Like "*結城市*" Or
                .Text Like "*下妻市*" Or
@@ -327,7 +328,7 @@ Partial Public Class 登録
                .Text Like "*君津市*" Or
                .Text Like "*八街市*" Or
                .Text Like "*印西市*" Or
-               .Text Like "*白井*" Or
+               .Text Like "*白井市*" Or
                .Text Like "*山武市*" Or
                .Text Like "*大網白里市*" Or
                .Text Like "*長柄町*" Or
@@ -362,7 +363,7 @@ Partial Public Class 登録
                .Text Like "*長泉町*" Or
                .Text Like "*小山町*" Or
                .Text Like "*川根本町*" Or
-               .Text Like "*森町*" Or
+               .Text Like "森町*" Or .Text Like "*[道府県郡]森町*" Or
                .Text Like "*豊橋市*" Or
                .Text Like "*一宮市*" Or
                .Text Like "*瀬戸市*" Or
@@ -396,9 +397,9 @@ Partial Public Class 登録
                .Text Like "*名張市*" Or
                .Text Like "*いなべ市*" Or
                .Text Like "*伊賀市*" Or
-               .Text Like "*木曾岬町*" Or
+               .Text Like "*木曽岬町*" Or
                .Text Like "*東員町*" Or
-               .Text Like "朝日町*" Or
+               .Text Like "朝日町*" Or .Text Like "*[道府県郡]朝日町*" Or
                .Text Like "*川越町*" Or
                .Text Like "*長浜市*" Or
                .Text Like "*野洲市*" Or
@@ -407,7 +408,7 @@ Partial Public Class 登録
                .Text Like "*城陽市*" Or
                .Text Like "*大山崎町*" Or
                .Text Like "*久御山町*" Or
-               .Text Like "*岬町*" Or
+               .Text Like "岬町*" Or .Text Like "*[道府県郡]岬町*" Or
                .Text Like "*太子町*" Or
                .Text Like "*河南町*" Or
                .Text Like "*千早赤阪村*" Or
@@ -442,7 +443,7 @@ Partial Public Class 登録
                .Text Like "*東広島市*" Or
                .Text Like "*廿日市市*" Or
                .Text Like "*海田町*" Or
-               .Text Like "*坂町*" Or
+               .Text Like "坂町*" Or .Text Like "*[道府県郡]坂町*" Or
                .Text Like "*周南市*" Or
                .Text Like "*高松市*" Or
                .Text Like "*北九州市*" Or
@@ -600,7 +601,7 @@ Partial Public Class 登録
                Not .Text Like "*八千代市*" And
                Not .Text Like "*袖ヶ浦市*" And
                Not .Text Like "*酒々井町*" And
-               Not .Text Like "*栄町*" And
+               Not .Text Like "栄町*" And Not .Text Like "*[道府県郡]栄町*" And
                Not .Text Like "*福生市*" And
                Not .Text Like "*武蔵村山市*" And
                Not .Text Like "*羽村市*" And
@@ -736,7 +737,7 @@ Partial Public Class 登録
                Not .Text Like "*君津市*" And
                Not .Text Like "*八街市*" And
                Not .Text Like "*印西市*" And
-               Not .Text Like "*白井*" And
+               Not .Text Like "*白井市*" And
                Not .Text Like "*山武市*" And
                Not .Text Like "*大網白里市*" And
                Not .Text Like "*長柄町*" And
@@ -771,7 +772,7 @@ Partial Public Class 登録
                Not .Text Like "*長泉町*" And
                Not .Text Like "*小山町*" And
                Not .Text Like "*川根本町*" And
-               Not .Text Like "*森町*" And
+               Not .Text Like "森町*" And Not .Text Like "*[道府県郡]森町*" And
                Not .Text Like "*豊橋市*" And
                Not .Text Like "*一宮市*" And
                Not .Text Like "*瀬戸市*" And
@@ -805,9 +806,9 @@ Partial Public Class 登録
                Not .Text Like "*名張市*" And
                Not .Text Like "*いなべ市*" And
                Not .Text Like "*伊賀市*" And
-               Not .Text Like "*木曾岬町*" And
+               Not .Text Like "*木曽岬町*" And
                Not .Text Like "*東員町*" And
-               Not .Text Like "朝日町*" And
+               Not .Text Like "朝日町*" And Not .Text Like "*[道府県郡]朝日町*" And
                Not .Text Like "*川越町*" And
                Not .Text Like "*長浜市*" And
                Not .Text Like "*野洲市*" And
@@ -816,7 +817,7 @@ Partial Public Class 登録
                Not .Text Like "*城陽市*" And
                Not .Text Like "*大山崎町*" And
                Not .Text Like "*久御山町*" And
-               Not .Text Like "*岬町*" And
+               Not .Text Like "岬町*" And Not .Text Like "*[道府県郡]岬町*" And
                Not .Text Like "*太子町*" And
                Not .Text Like "*河南町*" And
                Not .Text Like "*千早赤阪村*" And
@@ -851,7 +852,7 @@ Partial Public Class 登録
                Not .Text Like "*東広島市*" And
                Not .Text Like "*廿日市市*" And
                Not .Text Like "*海田町*" And
-               Not .Text Like "*坂町*" And
+               Not .Text Like "坂町*" And Not .Text Like "*[道府県郡]坂町*" And
                Not .Text Like "*周南市*" And
                Not .Text Like "*高松市*" And
                Not .Text Like "*北九州市*" And
