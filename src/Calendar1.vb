@@ -147,7 +147,7 @@ Public Class Calendar1
                 If count = 1 And currentYear = cbo年.Text And currentMonth = 1 Then lbl.ForeColor = colorToday    '元旦
                 If count = 14 And currentYear = cbo年.Text And currentMonth = 1 Then lbl.ForeColor = colorToday    '成人の日
                 If count = 11 And currentYear = cbo年.Text And currentMonth = 2 Then lbl.ForeColor = colorToday    '建国記念の日
-                If count = 20 And currentYear = Dtoday.Year And currentMonth = 3 Then lbl.ForeColor = colorToday  '春分の日
+                If count = 20 And currentYear = cbo年.Text And currentMonth = 3 Then lbl.ForeColor = colorToday  '春分の日
                 If count = 29 And currentYear = cbo年.Text And currentMonth = 4 Then lbl.ForeColor = colorToday    '昭和の日
                 If count = 3 And currentYear = cbo年.Text And currentMonth = 5 Then lbl.ForeColor = colorToday    '憲法記念日
                 If count = 4 And currentYear = cbo年.Text And currentMonth = 5 Then lbl.ForeColor = colorToday    'みどりの日
@@ -157,7 +157,7 @@ Public Class Calendar1
                 If count = 23 And currentYear = cbo年.Text And currentMonth = 9 Then lbl.ForeColor = colorToday    '秋分の日
                 If count = 13 And currentYear = cbo年.Text And currentMonth = 10 Then lbl.ForeColor = colorToday    '体育の日
                 If count = 3 And currentYear = cbo年.Text And currentMonth = 11 Then lbl.ForeColor = colorToday    '文化の日
-                If count = 24 And currentYear = Dtoday.Year And currentMonth = 11 Then lbl.ForeColor = colorToday '勤労感謝の日
+                If count = 24 And currentYear = cbo年.Text And currentMonth = 11 Then lbl.ForeColor = colorToday '勤労感謝の日
                 If count = 23 And currentYear = cbo年.Text And currentMonth = 12 Then lbl.ForeColor = colorToday    '天皇誕生日
 
                 lbl.BorderStyle = BorderStyle.None

@@ -157,6 +157,7 @@ Partial Public Class 登録
         ' against 42,20), so the black text covers it and only its edge shows as a shadow.
         e.Graphics.DrawString(TXT, FT, Dsh, 46, 24) '灰色の影
         e.Graphics.DrawString(TXT, FT, Bsh, 42, 20) '黒い文字
+        FT.Dispose() : Dsh.Dispose() : Bsh.Dispose()
 
     End Sub
 
