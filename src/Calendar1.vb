@@ -37,13 +37,10 @@ Public Class Calendar1
         Dim days() As String = {"Sun", "Mon", "Tue", "Wed", "Thu", "Fri", "Sat"}
         Dim lblPosX As Integer
         Dim lblPosY As Integer
-        Dim lblTop As Integer = 20
-        Dim lblLeft As Integer = 10
+        Dim lblLeft As Integer = 20
+        Dim lblTop As Integer = 10
         Dim lblWidth As Integer = 30
         Dim lblHeight As Integer = 20
-        Dim lblBottom As Integer = 100
-        Dim fontBasic As New Font("MS UI Gothic", 9)
-        Dim fontMediumBasic As New Font("MS UI Gothic", 12)
         Dim fontBasicEB As New Font("Arial", 8)  'Arial
         Dim fontMediumEB As New Font("Arial", 12)  'Arial
         Dim colorWM As Color = Color.SteelBlue
@@ -71,9 +68,8 @@ Public Class Calendar1
                 .ForeColor = colorWM
                 .Width = lblWidth : .Height = lblHeight
                 .TextAlign = ContentAlignment.MiddleCenter
-                ' lblTop supplies X and lblLeft supplies Y here, so the weekday header sits at y =
-                ' 10 + 20 = 30.
-                .Location = New Point(lblTop + (lblWidth * i), lblLeft + lblHeight)
+                ' The weekday header sits one label height down, at y = 10 + 20 = 30.
+                .Location = New Point(lblLeft + (lblWidth * i), lblTop + lblHeight)
             End With
             Me.Controls.Add(lbl(i))
         Next i
@@ -86,10 +82,10 @@ Public Class Calendar1
                 .Font = fontMediumEB
                 .ForeColor = colorWM
                 .Width = lblWidth : .Height = lblHeight
-                lblPosX = (lblWidth * (i Mod 7)) + lblTop
+                lblPosX = (lblWidth * (i Mod 7)) + lblLeft
                 ' Date rows start at y = 10 + 40 = 50; six rows of 20 end at 170, inside the
                 ' 176-high client area.
-                lblPosY = (lblHeight * (i \ 7)) + lblLeft + lblHeight * 2
+                lblPosY = (lblHeight * (i \ 7)) + lblTop + lblHeight * 2
                 .Location = New Point(lblPosX, lblPosY)
 
                 .BackColor = colorBack
@@ -119,7 +115,6 @@ Public Class Calendar1
         Dim daysInMonth As Integer = Date.DaysInMonth(currentYear, currentMonth)
         Dim colorToday As Color = Color.Tomato
         Dim colorWM As Color = Color.SteelBlue
-        Dim colorBack As Color = Color.Gainsboro
         Dim count As Integer = 0
         '
         '年月
@@ -202,11 +197,11 @@ Public Class Calendar1
         '選択した日付を「H23.01.05」の形式で作成
         '
         '認定有効期間開始の作成
-        regDate = IIf(DateSerial(currentYear, currentMonth, currentDay) < #5/1/2019#, "H" & currentYear.ToString("0000") - 1988, "R" & currentYear.ToString("0000") - 2018) & "." & currentMonth.ToString("00") & "." & currentDay.ToString("00")
+        regDate = IIf(DateSerial(currentYear, currentMonth, currentDay) < #5/1/2019#, "H" & currentYear - 1988, "R" & currentYear - 2018) & "." & currentMonth.ToString("00") & "." & currentDay.ToString("00")
 
         '6か月後の月の1日の前日を求める
         '認定有効期間終了の作成
-        wrk = CStr(currentYear.ToString("0000")) & "." & CStr(currentMonth.ToString("00")) & "." & CStr(currentDay.ToString("00"))
+        wrk = currentYear.ToString("0000") & "." & currentMonth.ToString("00") & "." & currentDay.ToString("00")
         Dim wrk2 As String
         ' Month + 6 can pass 12; DateSerial rolls into the next year. Example: 2011.10.05 gives
         ' DateSerial(2011, 16, 1) = 2012-04-01, and the day before is 2012-03-31. The slicing
@@ -272,17 +267,15 @@ Public Class Calendar1
     End Sub
 
     Private Sub cbo月_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo月.SelectedIndexChanged
-        Dim D As New DateTime(currentYear, currentMonth, currentDay)
         ' The day is kept within the chosen month, as AddMonths does: year 2013, month 2, day 31
         ' gives 28 February. UpdateCalendar then writes the month back to both combos.
-        D = DateSerial(cbo年.Text, cbo月.Text, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, cbo月.Text)))
+        Dim D As Date = DateSerial(cbo年.Text, cbo月.Text, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, cbo月.Text)))
         currentYear = D.Year : currentMonth = D.Month : currentDay = D.Day
         UpdateCalendar()
     End Sub
 
     Private Sub cbo年_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbo年.SelectedIndexChanged
-        Dim D As New DateTime(currentYear, currentMonth, currentDay)
-        D = DateSerial(cbo年.Text, currentMonth, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, currentMonth)))
+        Dim D As Date = DateSerial(cbo年.Text, currentMonth, Math.Min(currentDay, Date.DaysInMonth(cbo年.Text, currentMonth)))
         currentYear = D.Year : currentMonth = D.Month : currentDay = D.Day
         UpdateCalendar()
     End Sub
