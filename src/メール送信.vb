@@ -1,7 +1,6 @@
 Imports System.Net.Mime
 Imports System.Net.Mail
 Public Class メール送信
-    Dim i As Integer
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' In the trial this only shows a notice; nothing is sent and the reply is not used.
         MsgBox("「正規版」では、SMTPサーバー名、送付先のメールアドレスを入力し、このボタンを押せば、本画面の内容で直接「送付先」へ添付ファイル付きメールを送信できますが、" + vbCrLf + "「体験版」のため,本機能は割愛してあります。", vbOKCancel + vbQuestion, "送信")
